@@ -1,0 +1,2 @@
+Partial Class GymDataSet5
+End Class

@@ -1,0 +1,81 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPOSReport
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.DSTransaction = New GymSystem.DSTransaction()
+        Me.tblTransactionProductBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.tblTransactionProductTableAdapter = New GymSystem.DSTransactionTableAdapters.tblTransactionProductTableAdapter()
+        CType(Me.DSTransaction, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.tblTransactionProductBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.tblTransactionProductBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "GymSystem.Report5.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(500, 574)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'DSTransaction
+        '
+        Me.DSTransaction.DataSetName = "DSTransaction"
+        Me.DSTransaction.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'tblTransactionProductBindingSource
+        '
+        Me.tblTransactionProductBindingSource.DataMember = "tblTransactionProduct"
+        Me.tblTransactionProductBindingSource.DataSource = Me.DSTransaction
+        '
+        'tblTransactionProductTableAdapter
+        '
+        Me.tblTransactionProductTableAdapter.ClearBeforeFill = True
+        '
+        'frmPOSReport
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources.Final_CyneNexGym_BG_31
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ClientSize = New System.Drawing.Size(500, 574)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "frmPOSReport"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "POS Report"
+        CType(Me.DSTransaction, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tblTransactionProductBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents tblTransactionProductBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DSTransaction As GymSystem.DSTransaction
+    Friend WithEvents tblTransactionProductTableAdapter As GymSystem.DSTransactionTableAdapters.tblTransactionProductTableAdapter
+End Class
