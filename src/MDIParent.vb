@@ -91,7 +91,7 @@ Public Class MDIParent
     End Sub
 
     Private Sub CustomerToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim frmEmployee As New frmNewCustomer
+        Dim frmEmployee As New frmAdminCustomer
         frmEmployee.MdiParent = Me
         frmEmployee.Show()
     End Sub
@@ -111,13 +111,13 @@ Public Class MDIParent
     End Sub
 
     Private Sub PurchaseToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim frmAddPurchase As New frmAddPurchase
+        Dim frmAddPurchase As New frmAdminPayment
         frmAddPurchase.MdiParent = Me
         frmAddPurchase.Show()
     End Sub
 
     Private Sub ServiceToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim frmPayService As New frmPaymentService
+        Dim frmPayService As New frmAdminPOS
         frmPayService.MdiParent = Me
         frmPayService.Show()
     End Sub

@@ -95,7 +95,7 @@ Public Class frmAdminCustomer
         cmbCategory.Enabled = True
         txtExpiration.Enabled = True
         DateTimePicker1.Enabled = True
-        btnSave.Enabled = True
+        btnSave1.Enabled = True
     End Sub
 
     ''' <summary>

@@ -66,7 +66,7 @@ Public Class frmAdminProduct
         dr.Close()
         conn.Close()
 
-        btnSave.Enabled = True
+        btnSave1.Enabled = True
 
         txtPrice.Enabled = True
         txtProductCategory.Enabled = True
