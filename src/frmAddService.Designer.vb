@@ -110,7 +110,6 @@ Partial Class frmAddService
         Me.cmbMCategory.Name = "cmbMCategory"
         Me.cmbMCategory.Size = New System.Drawing.Size(180, 26)
         Me.cmbMCategory.TabIndex = 11
-        Me.cmbMCategory.Visible = False
         '
         'Label5
         '
@@ -123,7 +122,6 @@ Partial Class frmAddService
         Me.Label5.Size = New System.Drawing.Size(155, 18)
         Me.Label5.TabIndex = 10
         Me.Label5.Text = "Member Category:"
-        Me.Label5.Visible = False
         '
         'cmbCategory
         '

@@ -189,7 +189,7 @@ Public Class frmAddService
             str = "Update tblServices set Category = ?, ServiceName = ?, Price = ? where ID = ?"
             cmd = New OleDbCommand(str, conn)
             cmd.Parameters.AddWithValue("?", cmbCategory.Text)
-            cmd.Parameters.AddWithValue("?", txtName.Text)
+            cmd.Parameters.AddWithValue("?", cmbMCategory.Text)
             cmd.Parameters.AddWithValue("?", txtPrice.Text)
             cmd.Parameters.AddWithValue("?", txtCode.Text)
             cmd.ExecuteNonQuery()
