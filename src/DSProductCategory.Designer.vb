@@ -592,3 +592,14 @@ Public Class DSProductCategory
         End Property
     End Class
 End Class
+
+Namespace DSProductCategoryTableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function FillBy1(ByVal dataTable As DSProductCategory.ProductInfoDataTable) As Integer
+            Return FillTable(dataTable, "SELECT DISTINCT Category FROM ProductInfo")
+        End Function
+    End Class
+End Namespace

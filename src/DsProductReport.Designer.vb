@@ -703,3 +703,14 @@ Public Class DsProductReport
         End Property
     End Class
 End Class
+
+Namespace DsProductReportTableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As DsProductReport.ProductInfoDataTable) As Integer
+            Return FillTable(dataTable, "SELECT ProductCode, Category, ProductName, Quantity FROM ProductInfo")
+        End Function
+    End Class
+End Namespace

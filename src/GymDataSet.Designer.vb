@@ -584,3 +584,14 @@ Partial Public Class GymDataSet
         End Property
     End Class
 End Class
+
+Namespace GymDataSetTableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As GymDataSet.ProductInfoDataTable) As Integer
+            Return FillTable(dataTable, "SELECT DISTINCT Category FROM ProductInfo")
+        End Function
+    End Class
+End Namespace

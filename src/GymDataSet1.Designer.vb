@@ -578,3 +578,14 @@ Public Class GymDataSet1
         End Property
     End Class
 End Class
+
+Namespace GymDataSet1TableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function FillBy1(ByVal dataTable As GymDataSet1.ProductInfoDataTable, ByVal Category As String) As Integer
+            Return FillTable(dataTable, "SELECT ProductCode FROM ProductInfo WHERE Category = ?", Category)
+        End Function
+    End Class
+End Namespace

@@ -670,3 +670,14 @@ Partial Public Class GymDataSet2
         End Property
     End Class
 End Class
+
+Namespace GymDataSet2TableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function FillBy3(ByVal dataTable As GymDataSet2.ProductInfoDataTable, ByVal ProductCode As String) As Integer
+            Return FillTable(dataTable, "SELECT ProductName FROM ProductInfo WHERE ProductCode = ?", ProductCode)
+        End Function
+    End Class
+End Namespace

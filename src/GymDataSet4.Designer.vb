@@ -707,3 +707,18 @@ Public Class GymDataSet4
         End Property
     End Class
 End Class
+
+Namespace GymDataSet4TableAdapters
+
+    Public Class tblServicesTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As GymDataSet4.tblServicesDataTable) As Integer
+            Return FillTable(dataTable, "SELECT ServiceCode, Category, MCategory, Price FROM tblServices")
+        End Function
+
+        Public Function FillBy1(ByVal dataTable As GymDataSet4.tblServicesDataTable) As Integer
+            Return FillTable(dataTable, "SELECT DISTINCT Category FROM tblServices")
+        End Function
+    End Class
+End Namespace

@@ -703,3 +703,22 @@ Partial Public Class GymDataSet5
         End Property
     End Class
 End Class
+
+Namespace GymDataSet5TableAdapters
+
+    Public Class ProductInfoTableAdapter
+        Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As GymDataSet5.ProductInfoDataTable) As Integer
+            Return FillTable(dataTable, "SELECT ProductCode, ProductName, ProductPrice, Quantity FROM ProductInfo")
+        End Function
+
+        Public Function FillBy2(ByVal dataTable As GymDataSet5.ProductInfoDataTable, ByVal ProductName As String) As Integer
+            Return FillTable(dataTable, "SELECT ProductCode, ProductName, ProductPrice, Quantity FROM ProductInfo WHERE ProductName = ?", ProductName)
+        End Function
+
+        Public Function FillBy3(ByVal dataTable As GymDataSet5.ProductInfoDataTable, ByVal Category As String) As Integer
+            Return FillTable(dataTable, "SELECT ProductCode, ProductName, ProductPrice, Quantity FROM ProductInfo WHERE Category = ?", Category)
+        End Function
+    End Class
+End Namespace

@@ -47,10 +47,10 @@ Partial Class frmAdminPOS
         Me.TblMembershipTableAdapter = New GymSystem.DSMembershipTableAdapters.tblMembershipTableAdapter()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.DSService = New GymSystem.DSService()
+        Me.DSService = New GymSystem.GymDataSet4()
         Me.TblServicesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.TblServicesTableAdapter = New GymSystem.DSServiceTableAdapters.tblServicesTableAdapter()
+        Me.TblServicesTableAdapter = New GymSystem.GymDataSet4TableAdapters.tblServicesTableAdapter()
         Me.btnOUT = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.ListView1 = New System.Windows.Forms.ListView()
@@ -73,14 +73,14 @@ Partial Class frmAdminPOS
         Me.btnOrder = New System.Windows.Forms.Button()
         Me.txtPrice = New System.Windows.Forms.TextBox()
         Me.cmbProduct = New System.Windows.Forms.ComboBox()
-        Me.DSPCategory = New GymSystem.DSPCategory()
+        Me.DSPCategory = New GymSystem.DSProductCategory()
         Me.ProductInfoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtQuantity = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.cmbItems = New System.Windows.Forms.ComboBox()
-        Me.DSPName = New GymSystem.DSPName()
+        Me.DSPName = New GymSystem.GymDataSet5()
         Me.ProductInfoBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.Label3 = New System.Windows.Forms.Label()
         Me.btnCashOut = New System.Windows.Forms.Button()
@@ -88,8 +88,8 @@ Partial Class frmAdminPOS
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.btnAdd = New System.Windows.Forms.Button()
-        Me.ProductInfoTableAdapter = New GymSystem.DSPCategoryTableAdapters.ProductInfoTableAdapter()
-        Me.ProductInfoTableAdapter1 = New GymSystem.DSPNameTableAdapters.ProductInfoTableAdapter()
+        Me.ProductInfoTableAdapter = New GymSystem.DSProductCategoryTableAdapters.ProductInfoTableAdapter()
+        Me.ProductInfoTableAdapter1 = New GymSystem.GymDataSet5TableAdapters.ProductInfoTableAdapter()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.txtServiceRate = New System.Windows.Forms.TextBox()
         Me.ListView2 = New System.Windows.Forms.ListView()
@@ -865,9 +865,9 @@ Partial Class frmAdminPOS
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents DSService As GymSystem.DSService
+    Friend WithEvents DSService As GymSystem.GymDataSet4
     Friend WithEvents TblServicesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TblServicesTableAdapter As GymSystem.DSServiceTableAdapters.tblServicesTableAdapter
+    Friend WithEvents TblServicesTableAdapter As GymSystem.GymDataSet4TableAdapters.tblServicesTableAdapter
     Friend WithEvents btnOUT As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
@@ -892,12 +892,12 @@ Partial Class frmAdminPOS
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents cmbProduct As System.Windows.Forms.ComboBox
-    Friend WithEvents DSPCategory As GymSystem.DSPCategory
+    Friend WithEvents DSPCategory As GymSystem.DSProductCategory
     Friend WithEvents ProductInfoBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ProductInfoTableAdapter As GymSystem.DSPCategoryTableAdapters.ProductInfoTableAdapter
-    Friend WithEvents DSPName As GymSystem.DSPName
+    Friend WithEvents ProductInfoTableAdapter As GymSystem.DSProductCategoryTableAdapters.ProductInfoTableAdapter
+    Friend WithEvents DSPName As GymSystem.GymDataSet5
     Friend WithEvents ProductInfoBindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents ProductInfoTableAdapter1 As GymSystem.DSPNameTableAdapters.ProductInfoTableAdapter
+    Friend WithEvents ProductInfoTableAdapter1 As GymSystem.GymDataSet5TableAdapters.ProductInfoTableAdapter
     Friend WithEvents txtPrice As System.Windows.Forms.TextBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Friend WithEvents btnOrder As System.Windows.Forms.Button
