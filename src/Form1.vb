@@ -17,7 +17,9 @@ Public Class Form1
                 cmd.Parameters.AddWithValue("?", txtPassword.Text)
                 dr = cmd.ExecuteReader
                 If dr.HasRows Then
-                    MDIParent.Show()
+                    ' Inside a form, a bare MDIParent would name Me.MdiParent, so the default instance is named
+                    ' through My.Forms.
+                    My.Forms.MDIParent.Show()
                     Me.Hide()
                 Else
                     MsgBox("Invalid Username or Password")
