@@ -539,13 +539,14 @@ Public Class frmAdminPOS
         cmd2.Parameters.AddWithValue("@TransactionID", txtTransaction.Text)
         conn.Open()
         dr = cmd2.ExecuteReader
+        txtItemNo.Text = ""
         While dr.Read
             txtItemNo.Text = dr(0)
 
         End While
 
-        ' The ItemNo taken is from the last row returned, not the largest. Val gives 0 for an
-        ' empty box, so numbering starts at 1.
+        ' The ItemNo taken is from the last row returned, not the largest. The box is emptied
+        ' before reading, so a transaction with no lines yet starts at 1 (Val gives 0 for "").
         txtItemNo.Text = Val(txtItemNo.Text) + 1
         dr.Close()
         conn.Close()
