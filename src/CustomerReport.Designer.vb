@@ -78,7 +78,8 @@ Partial Class CustomerReport
         'ComboBox1
         '
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomerInfoBindingSource2, "Category", True))
-        Me.ComboBox1.DataSource = Me.CustomerInfoBindingSource1
+        'Mono does not follow a BindingSource chained on another one, so the list is the member types' own.
+        Me.ComboBox1.DataSource = Me.CustomerInfoBindingSource2
         Me.ComboBox1.DisplayMember = "Category"
         Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox1.FormattingEnabled = True

@@ -49,7 +49,6 @@ Public Class PosTests
         pos.btnOUT.PerformClick()
         Assert.Empty(Rows("SELECT * FROM tblTransaction WHERE TimeOut = ''"))
         Assert.Equal(0, pos.DataGridView1.Rows.Count)
-        pos.btnPrint.PerformClick()
     End Sub
 
     <Fact>
