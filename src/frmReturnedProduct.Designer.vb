@@ -164,7 +164,7 @@ Partial Class frmReturnedProduct
         '
         'cmbProductCode
         '
-        Me.cmbProductCode.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GymDataSet1, "ProductInfo.ProductCode", True))
+        Me.cmbProductCode.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductInfoBindingSource1, "ProductCode", True))
         Me.cmbProductCode.DataSource = Me.ProductInfoBindingSource1
         Me.cmbProductCode.DisplayMember = "ProductCode"
         Me.cmbProductCode.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -196,7 +196,7 @@ Partial Class frmReturnedProduct
         '
         'cmbCategory
         '
-        Me.cmbCategory.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GymDataSet, "ProductInfo.Category", True))
+        Me.cmbCategory.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductInfoBindingSource, "Category", True))
         Me.cmbCategory.DataSource = Me.ProductInfoBindingSource
         Me.cmbCategory.DisplayMember = "Category"
         Me.cmbCategory.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
