@@ -93,7 +93,7 @@ Partial Class frmAdminCustomer
         'txtExpiration
         '
         Me.txtExpiration.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!)
-        Me.txtExpiration.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.txtExpiration.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.txtExpiration.Location = New System.Drawing.Point(591, 152)
         Me.txtExpiration.Name = "txtExpiration"
         Me.txtExpiration.Size = New System.Drawing.Size(200, 26)

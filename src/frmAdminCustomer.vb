@@ -486,6 +486,7 @@ Public Class frmAdminCustomer
         txtContactNo.Text = DataGridView1.Item(9, row).Value
         lblDate.Text = DataGridView1.Item(10, row).Value
         txtExpiration.Text = DataGridView1.Item(11, row).Value
+        btnEdit.Enabled = True
 
 
     End Sub
