@@ -18,6 +18,12 @@ Public Class LoginTests
         Assert.True(admin.Visible)
         Assert.False(login.Visible)
         Assert.Equal(Format(Now, "MMMM dd, yyyy"), admin.lblDate2.Text)
+        Dim shown = admin.lblTime.Text
+        Dim waited = Stopwatch.StartNew()
+        While admin.lblTime.Text = shown AndAlso waited.ElapsedMilliseconds < 3000
+            Application.DoEvents()
+        End While
+        Assert.True(Date.TryParse(admin.lblTime.Text, Nothing), "the clock runs: " & admin.lblTime.Text)
     End Sub
 
     <Fact>

@@ -122,4 +122,13 @@ Public Class ProductTests
         Assert.Equal("Record Deleted!", Messages.Last())
         Assert.Empty(Rows("SELECT * FROM ProductInfo"))
     End Sub
+
+    <Fact>
+    Public Sub PaymentFormOpensWithOnlyTheCategoryOpenAndFiltersItsKeys()
+        Dim f = Open(New frmAdminPayment)
+        Assert.Equal({True, False, False}, {f.txtProductCategory.Enabled, f.txtProductName.Enabled, f.txtPrice.Enabled})
+        Type(f.txtPrice, "a1.2.x")
+        Type(f.txtProductQuantity, "b3.4")
+        Assert.Equal({"1.2", "34"}, {f.txtPrice.Text, f.txtProductQuantity.Text})
+    End Sub
 End Class
