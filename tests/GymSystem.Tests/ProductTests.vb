@@ -58,6 +58,24 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub SaveRefusesACodeThatARowHoldsAndTheProductReportStillOpens()
+        Exec("INSERT INTO ProductInfo VALUES " & Water.Replace("DR0001", "DR0002"))
+        Dim admin = Open(New MDIParent)
+        admin.AddNewProductToolStripMenuItem.PerformClick()
+        Dim f = admin.MdiChildren.OfType(Of frmAdminProduct).Single()
+        f.txtProductCategory.Text = "Drink"
+        f.btnAdd1.PerformClick()
+        f.txtProductName.Text = "Juice" : f.txtProductQuantity.Text = "5"
+        f.btnSave1.PerformClick()
+        Assert.Equal("DR0002", f.txtProductNo.Text)
+        Assert.Contains("ProductCode", Messages.Single())
+        Assert.Equal("DR0002|Water", Rows("SELECT ProductCode, ProductName FROM ProductInfo").Single())
+        admin.ProductsToolStripMenuItem.PerformClick()
+        Dim grid = admin.MdiChildren.OfType(Of frmProductReport).Single().ReportViewer1.Controls.OfType(Of DataGridView).Single()
+        Assert.Equal("Water", grid(2, 0).Value)
+    End Sub
+
+    <Fact>
     Public Sub GridClickLoadsTheRowAndEditThenUpdateSavesIt()
         Exec("INSERT INTO ProductInfo VALUES " & Water)
         Dim f = Open(New frmAdminProduct)
