@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 Imports Mono.Data.Sqlite
+Imports Microsoft.Reporting.WinForms
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -57,6 +58,12 @@ Public MustInherit Class GymTest
     Protected Shared Sub DropDown(combo As ComboBox)
         Raise(combo, "OnDropDown", EventArgs.Empty)
     End Sub
+
+    ''' <summary>The rows that a report viewer shows, each as its cells joined by "|".</summary>
+    Protected Shared Function Shown(viewer As ReportViewer) As List(Of String)
+        Dim grid = viewer.Controls.OfType(Of DataGridView).Single()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList()
+    End Function
 
     Protected Function Connect() As SqliteConnection
         Dim db As New SqliteConnection("Data Source=" & Path.Combine(Root, "Gym", "Gym.mdb"))

@@ -71,8 +71,7 @@ Public Class ProductTests
         Assert.Contains("ProductCode", Messages.Single())
         Assert.Equal("DR0002|Water", Rows("SELECT ProductCode, ProductName FROM ProductInfo").Single())
         admin.ProductsToolStripMenuItem.PerformClick()
-        Dim grid = admin.MdiChildren.OfType(Of frmProductReport).Single().ReportViewer1.Controls.OfType(Of DataGridView).Single()
-        Assert.Equal("Water", grid(2, 0).Value)
+        Assert.Equal({"DR0002|Drink|Water|10"}, Shown(admin.MdiChildren.OfType(Of frmProductReport).Single().ReportViewer1))
     End Sub
 
     <Fact>

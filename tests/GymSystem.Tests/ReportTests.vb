@@ -1,13 +1,5 @@
-Imports Microsoft.Reporting.WinForms
-
 Public Class ReportTests
     Inherits GymTest
-
-    ''' <summary>The rows that a report viewer shows, each as its cells joined by "|".</summary>
-    Private Shared Function Shown(viewer As ReportViewer) As List(Of String)
-        Dim grid = viewer.Controls.OfType(Of DataGridView).Single()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList()
-    End Function
 
     <Fact>
     Public Sub CustomerReportShowsTheCustomersOfTheChosenType()
