@@ -125,7 +125,7 @@ Partial Class frmAddService
         '
         'cmbCategory
         '
-        Me.cmbCategory.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DSServiceName, "tblServiceName.ServiceName", True))
+        Me.cmbCategory.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblServiceNameBindingSource, "ServiceName", True))
         Me.cmbCategory.DataSource = Me.TblServiceNameBindingSource
         Me.cmbCategory.DisplayMember = "ServiceName"
         Me.cmbCategory.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!)

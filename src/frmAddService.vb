@@ -7,8 +7,8 @@ Public Class frmAddService
     End Sub
 
     ''' <summary>
-    ''' Builds the next service code from the first two letters of the category plus a count of
-    ''' every row in tblServices, across all categories.
+    ''' Builds the next service code from the first two letters of the category plus one past the
+    ''' highest number that tblServices holds under those letters.
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         cmbCategory.Enabled = True
@@ -22,7 +22,6 @@ Public Class frmAddService
         cmd = New OleDbCommand(str, conn)
         dr = cmd.ExecuteReader()
 
-        ' A category name shorter than two characters makes the Substring call below throw.
         If cmbCategory.Text = "" Then
             MsgBox("Please select Category first or Add new Service Name")
         Else
@@ -30,7 +29,7 @@ Public Class frmAddService
 
             Dim zeroes As String = "00"
             Dim cat As String = "00"
-            cat = cmbCategory.Text.Substring(0, 2)
+            cat = Mid(cmbCategory.Text, 1, 2)
 
             Dim name As String
             name = cmbCategory.Text
@@ -40,15 +39,18 @@ Public Class frmAddService
             Dim pid As Integer
 
             num = 0
-            ' Each row read bumps the suffix by one. With three rows and category "Yoga" the code
-            ' goes "Yo0001", "Yo0002", then "Yo0003". With no rows the code box is left unchanged,
-            ' and past 99 rows the suffix grows to three digits.
+            ' Each row of these letters with the highest number so far sets the code one past it.
+            ' With "Yo0001" and "Yo0003" stored and category "Yoga" the code is "Yo0004"; with none
+            ' it is "Yo0001", and past 99 the suffix grows to three digits.
+            txtCode.Text = make & "01"
             While dr.Read()
 
-                pid = CInt(make.Substring(2, make.Length - 2))
-                pid += 1
-                make = make.Substring(0, 4) & pid.ToString("00")
-                txtCode.Text = make
+                If Mid(dr("ServiceCode"), 1, Len(cat)) = cat AndAlso Val(Mid(dr("ServiceCode"), Len(cat) + 1)) >= pid Then
+                    pid = Val(Mid(dr("ServiceCode"), Len(cat) + 1))
+                    pid += 1
+                    make = cat & zeroes & pid.ToString("00")
+                    txtCode.Text = make
+                End If
 
             End While
         End If
@@ -212,6 +214,7 @@ Public Class frmAddService
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
         DataGridView1.Refresh()
     End Sub
 

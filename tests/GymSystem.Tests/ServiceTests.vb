@@ -23,8 +23,14 @@ Public Class ServiceTests
         Dim form = OpenFromMenu()
         Assert.Equal({"Yoga", "Boxing"}, Items(form.cmbCategory))
         form.btnAdd.PerformClick()
-        ' The category's first two letters, then a count of every service row.
-        Assert.Equal("Yo0002", form.txtCode.Text)
+        Assert.True(form.cmbCategory.Focus())
+        form.cmbCategory.SelectedIndex = 1
+        Assert.True(form.txtPrice.Focus())
+        form.cmbCategory.SelectedIndex = 0
+        Assert.Equal({"Yoga", "Boxing"}, Items(form.cmbCategory))
+        form.btnAdd.PerformClick()
+        ' The category's first two letters, then one past the highest number of that category.
+        Assert.Equal("Yo0001", form.txtCode.Text)
         form.cmbMCategory.Text = "Student"
         form.txtPrice.Text = "80"
         form.btnSave.PerformClick()
@@ -41,8 +47,23 @@ Public Class ServiceTests
         ClickRow(form.DataGridView1, 0)
         form.btnDelete.PerformClick()
         Assert.Equal({"Record Saved Successfully!", "Record Updated Successfully!", "Are you sure you want to delete the record?", "Record Deleted!"}, Messages)
-        Assert.Equal({"Bo0002|Yoga|Promo|60", "Yo0002|Yoga|Student|80"}, Rows(AllServices))
+        Assert.Equal({"Bo0002|Yoga|Promo|60", "Yo0001|Yoga|Student|80"}, Rows(AllServices))
         Assert.Equal(2, form.DataGridView1.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AddNumbersPastTheHighestCodeOfTheCategory()
+        Exec("INSERT INTO tblServiceName VALUES ('X'); DELETE FROM tblServices WHERE ServiceCode = 'Bo0001'")
+        Dim form = OpenFromMenu()
+        Dim codes As New List(Of String)
+        For Each index In {1, 2}
+            form.btnAdd.PerformClick()
+            form.cmbCategory.SelectedIndex = index
+            form.btnAdd.PerformClick()
+            codes.Add(form.txtCode.Text)
+        Next
+        Assert.Equal({"Bo0003", "X0001"}, codes)
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
