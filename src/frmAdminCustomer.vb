@@ -57,6 +57,8 @@ Public Class frmAdminCustomer
         txtContactNo.Text = ""
         cmbGender.Text = ""
         cmbCategory.Text = ""
+        ' A grid click puts the row's join date here; a new customer joins today.
+        lblDate.Text = Format(Now.ToShortDateString, "")
 
         conn = New OleDb.OleDbConnection(cn)
         Dim cmd As New OleDb.OleDbCommand("Select CustomerNo from CustomerInfo", conn)
@@ -66,17 +68,18 @@ Public Class frmAdminCustomer
         Dim Number1 As String = "CUST0001"
         Dim NumLen As Integer
         Dim NewNumber As String
-        ' The new number depends only on how many rows are read, not on the numbers stored. Each
-        ' row adds one: the seed "CUST0001" becomes "CUST00002" after one row, and three rows give
-        ' "CUST00004".
+        ' The new number is one past the highest number stored: with "CUST00001" and "CUST00007"
+        ' the next is "CUST00008".
         While dr.Read
-            Number = Number1
-            ' The digits after "CUST" are converted to Integer implicitly. "00002" becomes 2.
-            NumLen = Number.Substring(4, Number.Length - 4)
-            NumLen = NumLen + 1
-            NewNumber = Number.Substring(0, 4) & NumLen.ToString("00000")
-            Number1 = NewNumber
-            txtCustomerNo.Text = Number1
+            If Val(Mid(dr(0), 5)) >= NumLen Then
+                Number = dr(0)
+                ' The digits after "CUST" are converted to Integer implicitly. "00002" becomes 2.
+                NumLen = Number.Substring(4, Number.Length - 4)
+                NumLen = NumLen + 1
+                NewNumber = Number.Substring(0, 4) & NumLen.ToString("00000")
+                Number1 = NewNumber
+                txtCustomerNo.Text = Number1
+            End If
         End While
         dr.Close()
         conn.Close()
@@ -181,16 +184,14 @@ Public Class frmAdminCustomer
                     cat = cmbCategory.Text
                     ' These cuts assume the short date starts with the month, as M/d/yyyy does.
                     ' For "1/19/2012", Month is "1", Month1 is "1/" and Day is "19". For
-                    ' "11/05/2012", Month1 is "11" and LastNum is "05".
+                    ' "11/5/2012", Month1 is "11" and LastNum is "05": the day gets two digits.
                     Month = lblDate.Text.Substring(0, 1)
                     Month1 = lblDate.Text.Substring(0, 2)
-                    Day = lblDate.Text.Substring(2, 2)
-                    LastNum = lblDate.Text.Substring(3, 2)
-                    ' A first name shorter than two characters makes Substring throw. The catch
-                    ' below then reports it, but the CustomerInfo row above is already inserted,
-                    ' so no membership row is written.
+                    Day = lblDate.Text.Split("/")(1).PadLeft(2, "0")
+                    LastNum = Day
+                    ' A one-letter first name gives its one letter.
                     FName = txtLastName.Text.Substring(0, 1)
-                    MName = txtFirstName.Text.Substring(0, 2)
+                    MName = Mid(txtFirstName.Text, 1, 2)
 
                     Dim Nums As String
                     ' A one-digit month gets a leading zero. For first name "Maria", last name
@@ -401,6 +402,7 @@ Public Class frmAdminCustomer
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
         DataGridView1.Refresh()
     End Sub
 

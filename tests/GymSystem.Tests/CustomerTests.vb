@@ -23,13 +23,13 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub AddNumbersByCountingTheRows()
+    Public Sub AddNumbersPastTheHighestNumber()
         Dim f = Open(New frmAdminCustomer)
         f.btnAdd1.PerformClick()
         Assert.Equal("CUST00001", f.txtCustomerNo.Text)
-        Exec("INSERT INTO CustomerInfo (CustomerNo) VALUES ('CUST00001'), ('CUST00007')")
+        Exec("INSERT INTO CustomerInfo (CustomerNo) VALUES ('CUST00001'), ('CUST00007'), ('CUST00003')")
         f.btnAdd1.PerformClick()
-        Assert.Equal("CUST00003", f.txtCustomerNo.Text)
+        Assert.Equal("CUST00008", f.txtCustomerNo.Text)
     End Sub
 
     <Fact>
@@ -67,13 +67,13 @@ Public Class CustomerTests
     <Fact>
     Public Sub MembershipCodeIsFirstNameLastInitialAndTheDate()
         Dim f = Open(New frmAdminCustomer)
-        For Each joined In {"1/19/2026", "12/15/2026"}
+        For Each joined In {"1/19/2026", "12/15/2026", "1/5/2026", "12/5/2026"}
             f.btnAdd1.PerformClick()
             Fill(f, "Member")
             f.lblDate.Text = joined
             f.btnSave1.PerformClick()
         Next
-        Assert.Equal({"MaC0119" & Now.Year, "MaC1215" & Now.Year}, Rows("SELECT MembershipID FROM tblMembership"))
+        Assert.Equal({"MaC0119", "MaC1215", "MaC0105", "MaC1205"}.Select(Function(c) c & Now.Year), Rows("SELECT MembershipID FROM tblMembership"))
     End Sub
 
     <Fact>
@@ -91,6 +91,13 @@ Public Class CustomerTests
         Assert.Equal({"Record Updated Successfully!"}, Messages)
         Assert.Equal("CUST00001|Member|Cruz|Maria|Santos|Elm St|12/1/1990|36|Female|0917|1/19/2026|2/1/2027", Rows("SELECT * FROM CustomerInfo").Single())
         Assert.Equal("Elm St", f.DataGridView1(5, 0).Value)
+
+        ' A customer added after a grid click joins today.
+        ClickRow(f.DataGridView1, 0)
+        f.btnAdd1.PerformClick()
+        Fill(f, "Member")
+        f.btnSave1.PerformClick()
+        Assert.Equal({Now.ToShortDateString}, Rows("SELECT DateJoin FROM tblMembership"))
     End Sub
 
     <Fact>
