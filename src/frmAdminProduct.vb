@@ -16,19 +16,19 @@ Public Class frmAdminProduct
             If txtProductCategory.Text = "Drink" Then
                 Dim DR0001 As String = "DR0001"
                 Dim value1 As Integer = 0
-                ' An empty table skips this loop, and the default below is used only if the code
-                ' box is still blank.
+                ' With no code of this prefix stored the loop sets nothing, and the default below
+                ' is used.
                 While dr.Read
-                    ' Code generation takes one step per row in ProductInfo, of any category. The
-                    ' two characters after the prefix are converted to a number and bumped, so
-                    ' "DR0001" gives 1, then 2, and "DR0002". With three rows the result is
-                    ' "DR0004".
-                    value1 = DR0001.Substring(4, DR0001.Length - 4)
-                    value1 = value1 + 1
-                    DR0001 = DR0001.Substring(0, 4) + value1.ToString("00")
-                    txtProductNo.Text = DR0001
+                    ' Each code of this prefix with the highest number so far sets the code one
+                    ' past it: with "DR0001" and "DR0003" stored the result is "DR0004".
+                    If dr("ProductCode") Like "DR*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
+                        value1 = Mid(dr("ProductCode"), 3)
+                        value1 = value1 + 1
+                        DR0001 = DR0001.Substring(0, 4) + value1.ToString("00")
+                        txtProductNo.Text = DR0001
+                    End If
                 End While
-                If txtProductNo.Text = "" Then
+                If value1 = 0 Then
                     txtProductNo.Text = "DR0001"
 
                 End If
@@ -36,12 +36,14 @@ Public Class frmAdminProduct
                 Dim FO0001 As String = "FO0001"
                 Dim value1 As Integer = 0
                 While dr.Read
-                    value1 = FO0001.Substring(4, FO0001.Length - 4)
-                    value1 = value1 + 1
-                    FO0001 = FO0001.Substring(0, 4) + value1.ToString("00")
-                    txtProductNo.Text = FO0001
+                    If dr("ProductCode") Like "FO*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
+                        value1 = Mid(dr("ProductCode"), 3)
+                        value1 = value1 + 1
+                        FO0001 = FO0001.Substring(0, 4) + value1.ToString("00")
+                        txtProductNo.Text = FO0001
+                    End If
                 End While
-                If txtProductNo.Text = "" Then
+                If value1 = 0 Then
                     txtProductNo.Text = "FO0001"
 
                 End If
@@ -49,12 +51,14 @@ Public Class frmAdminProduct
                 Dim GA0001 As String = "GA0001"
                 Dim value1 As Integer = 0
                 While dr.Read
-                    value1 = GA0001.Substring(4, GA0001.Length - 4)
-                    value1 = value1 + 1
-                    GA0001 = GA0001.Substring(0, 4) + value1.ToString("00")
-                    txtProductNo.Text = GA0001
+                    If dr("ProductCode") Like "GA*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
+                        value1 = Mid(dr("ProductCode"), 3)
+                        value1 = value1 + 1
+                        GA0001 = GA0001.Substring(0, 4) + value1.ToString("00")
+                        txtProductNo.Text = GA0001
+                    End If
                 End While
-                If txtProductNo.Text = "" Then
+                If value1 = 0 Then
                     txtProductNo.Text = "GA0001"
 
                 End If
@@ -259,6 +263,7 @@ Public Class frmAdminProduct
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
 
         DataGridView1.Refresh()
     End Sub

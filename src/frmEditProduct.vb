@@ -34,6 +34,7 @@ Public Class frmEditProduct
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
 
         DataGridView1.Refresh()
 
@@ -80,6 +81,7 @@ Public Class frmEditProduct
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
 
         DataGridView1.Refresh()
 
@@ -118,6 +120,7 @@ Public Class frmEditProduct
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
+            conn.Close()
 
             DataGridView1.Refresh()
 

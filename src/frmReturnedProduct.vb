@@ -42,6 +42,7 @@ Public Class frmReturnedProduct
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -62,6 +63,7 @@ Public Class frmReturnedProduct
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        conn.Close()
     End Sub
 
     Private Sub ProductInfoBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductInfoBindingSource.CurrentChanged

@@ -27,18 +27,18 @@ Public Class ProductTests
     End Sub
 
     <Fact>
-    Public Sub AddPrefixesTheCodeByCategoryAndNeedsOne()
-        Exec("INSERT INTO ProductInfo VALUES " & Water)
+    Public Sub AddPrefixesTheCodeByCategoryNumbersPastItsHighestCodeAndNeedsOne()
+        Exec("INSERT INTO ProductInfo VALUES " & Water & ", " & Water.Replace("DR0001", "DR0003") & ", " & Water.Replace("DR0001", "FO0002"))
         Dim f = Open(New frmAdminProduct)
         f.btnAdd1.PerformClick()
         Assert.Equal({"Please select Category first"}, Messages)
         Dim codes As New List(Of String)
-        For Each category In {"Food", "Garment"}
+        For Each category In {"Drink", "Food", "Garment"}
             f.txtProductCategory.Text = category
             f.btnAdd1.PerformClick()
             codes.Add(f.txtProductNo.Text)
         Next
-        Assert.Equal({"FO0002", "GA0002"}, codes)
+        Assert.Equal({"DR0004", "FO0003", "GA0001"}, codes)
     End Sub
 
     <Fact>
@@ -65,6 +65,8 @@ Public Class ProductTests
         Dim f = admin.MdiChildren.OfType(Of frmAdminProduct).Single()
         f.txtProductCategory.Text = "Drink"
         f.btnAdd1.PerformClick()
+        Assert.Equal("DR0003", f.txtProductNo.Text)
+        ClickRow(f.DataGridView1, 0)
         f.txtProductName.Text = "Juice" : f.txtProductQuantity.Text = "5"
         f.btnSave1.PerformClick()
         Assert.Equal("DR0002", f.txtProductNo.Text)
@@ -121,6 +123,7 @@ Public Class ProductTests
         f.btnEdit.PerformClick()
         f.txtProductName.Text = "Juice" : f.txtProductQuantity.Text = "8"
         f.btnUpdate.PerformClick()
+        Assert.Equal(ConnectionState.Closed, conn.State)
         Assert.Equal({"Record Updated Successfully!"}, Messages)
         Assert.Equal("DR0001|Drink|Juice|20|8", Rows("SELECT ProductCode, Category, ProductName, ProductPrice, Quantity FROM ProductInfo").Single())
         Assert.Equal("Juice", f.DataGridView1(2, 0).Value)

@@ -33,6 +33,7 @@ Public Class ReturnedProductTests
         Assert.Equal("7", form.txtQuantity.Text)
         form.txtReturned.Text = "2"
         form.btnSave.PerformClick()
+        Assert.Equal(ConnectionState.Closed, conn.State)
         Assert.Equal({"Record Updated Successfully!"}, Messages)
         Assert.Equal({"FO001|2|" & Now.ToShortDateString}, Rows("SELECT ProductCode, ReturnedProduct, DateReturned FROM ProductInfo WHERE ReturnedProduct IS NOT NULL"))
     End Sub
