@@ -261,6 +261,7 @@ Public Class frmAdminPOS
         ' HasRows still reports true after the rows have been read, so the name lookup runs only
         ' when the membership was found.
         If dr.HasRows = True Then
+            dr.Close()
 
             str = "Select LastName, FirstName, MiddleName from CustomerInfo where CustomerNo = ?"
             cmd = New OleDbCommand(str, conn)
@@ -639,6 +640,8 @@ Public Class frmAdminPOS
                 MsgBox("Order In Queue!")
             Catch ex As Exception
                 MsgBox(ex.Message)
+                conn.Close()
+                Exit Sub
             End Try
             dr.Close()
             conn.Close()
@@ -666,8 +669,8 @@ Public Class frmAdminPOS
             dt = ds.Tables("tblTransactionProduct")
 
             ' i stays 0, so only the transaction's first product row is loaded, and its
-            ' ServiceRate becomes the rate below. The insert above must have left at least one
-            ' row, or this throws outside any Try.
+            ' ServiceRate becomes the rate below. A failed insert has left the handler above, so
+            ' the row is there.
             ListView2.Items.Add(dt.Rows(i).ItemArray(0))
             ListView2.Items(i).SubItems.Add(dt.Rows(i).ItemArray(1))
 
@@ -769,6 +772,7 @@ Public Class frmAdminPOS
         cmbProduct.Focus()
         cmbProduct.Text = ""
         cmbItems.Text = ""
+        txtPrice.Text = ""
         txtPrice.Visible = False
         txtQuantity.Visible = False
         txtPrice2.Visible = True
@@ -781,14 +785,14 @@ Public Class frmAdminPOS
     End Sub
 
     ''' <summary>
-    ''' Price and quantity must both be numeric, and this handler has no Try. The product is rounded
-    ''' half to even, so 12.50 × 3 = 37.5 gives 38.00.
+    ''' An empty price or quantity counts as 0, as while the quantity is retyped. The product is
+    ''' rounded half to even, so 12.50 × 3 = 37.5 gives 38.00.
     ''' </summary>
     Private Sub txtQuantity_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtQuantity.TextChanged
 
         Dim avgProductPrice As Integer
-        avgProductPrice = CDec(txtPrice.Text)
-        avgProductPrice = CDbl(txtPrice.Text) * CDbl(txtQuantity.Text)
+        avgProductPrice = Val(txtPrice.Text)
+        avgProductPrice = Val(txtPrice.Text) * Val(txtQuantity.Text)
         txtAmount.Text = Format(avgProductPrice, "0.00")
 
         Dim totalAmount As Double
@@ -824,10 +828,9 @@ Public Class frmAdminPOS
         Dim rate As Integer
         Dim hour As Integer
         rate = txtServiceRate.Text
-        hour = txtRoomRate.Text
+        hour = Val(txtRoomRate.Text)
 
-        ' Hours times rate: 3 hours at 150.00 gives 450.00. An empty hours box cannot be converted
-        ' to Integer and throws.
+        ' Hours times rate: 3 hours at 150.00 gives 450.00. An empty hours box counts as 0 hours.
         txtAmount.Text = hour * rate
 
         Dim changeValue As Integer
@@ -845,7 +848,7 @@ Public Class frmAdminPOS
         Dim changeAmount As Integer
 
         amount = txtAmount.Text
-        paidAmount = txtPaid.Text
+        paidAmount = Val(txtPaid.Text)
         ' Example: amount 176.00 and paid 200 give 24.00. Paying less gives a negative change such
         ' as -26.00. Both values are converted to Integer, so cents are rounded off.
         changeAmount = paidAmount - amount

@@ -38,14 +38,26 @@ Public Class PosTests
         DropDown(pos.cmbItems)
         Pick(pos.cmbItems, "Water")
         Assert.Equal("20.00", pos.txtPrice.Text)
+        pos.txtQuantity.Text = ""
         pos.txtQuantity.Text = "2"
         Assert.Equal("40.00", pos.txtAmount.Text)
         pos.btnOrder.PerformClick()
+        pos.btnOrder.PerformClick()
         Assert.Equal({"TR00001|100.00|1|Drink|Water|20.00|2|40.00"}, Rows("SELECT TransactionID, ServiceRate, ItemNo, Category, ProductName, ProductPrice, Quantity, Amount FROM tblTransactionProduct"))
+        Assert.Equal("Select Order First!", Messages.Last())
         Assert.Equal("140.00", pos.txtAmount.Text)
+        DropDown(pos.cmbProduct)
+        Pick(pos.cmbProduct, "Food")
+        DropDown(pos.cmbItems)
+        Pick(pos.cmbItems, "Bar")
+        pos.btnOrder.PerformClick()
+        Assert.Equal({"1|Water|40.00", "2|Bar|35.00"}, Rows("SELECT ItemNo, ProductName, Amount FROM tblTransactionProduct"))
+        Assert.Equal("175.00", pos.txtAmount.Text)
+        pos.txtPaid.Text = ""
+        Raise(pos.txtPaid, "OnLeave", EventArgs.Empty)
         pos.txtPaid.Text = "200"
         Raise(pos.txtPaid, "OnLeave", EventArgs.Empty)
-        Assert.Equal("60.00", pos.txtChange.Text)
+        Assert.Equal("25.00", pos.txtChange.Text)
         pos.btnOUT.PerformClick()
         Assert.Empty(Rows("SELECT * FROM tblTransaction WHERE TimeOut = ''"))
         Assert.Equal(0, pos.DataGridView1.Rows.Count)
@@ -69,6 +81,8 @@ Public Class PosTests
         Pick(pos.ComboBox1, "ROOM RENTAL")
         Assert.Equal("120.00", pos.txtServiceRate.Text)
         Assert.True(pos.txtRoomRate.Visible)
+        pos.txtRoomRate.Text = "2"
+        pos.txtRoomRate.Text = ""
         pos.txtRoomRate.Text = "3"
         Assert.Equal("360.00", pos.txtAmount.Text)
         pos.btnIN.PerformClick()
