@@ -33,6 +33,7 @@ Public Class PosTests
 
         ClickRow(pos.DataGridView1, 0)
         Assert.Equal("TR00001", pos.txtTransaction.Text)
+        pos.txtQuantity.Text = "2"
         DropDown(pos.cmbProduct)
         Pick(pos.cmbProduct, "Drink")
         DropDown(pos.cmbItems)
