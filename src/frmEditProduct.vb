@@ -30,7 +30,6 @@ Public Class frmEditProduct
             ds.Clear()
             da.Fill(ds, "ProductInfo")
             DataGridView1.DataSource = ds.Tables("ProductInfo")
-            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -116,7 +115,6 @@ Public Class frmEditProduct
                 ds.Clear()
                 da.Fill(ds, "ProductInfo")
                 DataGridView1.DataSource = ds.Tables("ProductInfo")
-                conn.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

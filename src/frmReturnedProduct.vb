@@ -38,7 +38,6 @@ Public Class frmReturnedProduct
                 ' quantity stays shown.
                 txtQuantity.Text = dr("Quantity".ToString)
             End While
-            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
