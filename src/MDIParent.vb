@@ -183,7 +183,7 @@ Public Class MDIParent
     ''' F2 open their forms as separate top-level windows, not MDI children, and every press creates
     ''' another instance.
     ''' </summary>
-    Private Sub frmCashier_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub MDIParent_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.F1 Then
             Dim frmPayments As New frmAdminPOS

@@ -276,7 +276,7 @@ Public Class frmAdminCustomer
     ''' Digits are blocked while typing. Other characters, and text pasted without a key press, pass
     ''' through.
     ''' </summary>
-    Private Sub txtCustomerName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLastName.KeyPress
+    Private Sub txtLastName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLastName.KeyPress
         Dim numbers As Char = e.KeyChar
         If Char.IsNumber(numbers) Then
             e.Handled = True

@@ -69,7 +69,7 @@ Public Class frmAdminPOS
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTimeIn.TextChanged
+    Private Sub txtTimeIn_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTimeIn.TextChanged
 
 
     End Sub
@@ -292,7 +292,7 @@ Public Class frmAdminPOS
         Me.TblServicesTableAdapter.FillBy1(Me.DSService.tblServices)
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles btnOUT.Click
+    Private Sub btnOUT_Click(sender As System.Object, e As System.EventArgs) Handles btnOUT.Click
 
         Dim result As Integer = MsgBox("Are you sure you want to log out?", MsgBoxStyle.YesNo, "Iron Peak Fitness")
         ' The clock is refreshed after the answer, so the stored time-out is the moment the user
@@ -339,7 +339,7 @@ Public Class frmAdminPOS
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles btnIN.Click
+    Private Sub btnIN_Click(sender As System.Object, e As System.EventArgs) Handles btnIN.Click
         ' Checks run in this order and stop at the first empty field, which gets focus.
         If cmbCategory.Text = "" Then
             MsgBox("Please select first")
