@@ -57,9 +57,9 @@ Public Class MDIParent
     ''' before Show keeps the form inside this window, and it closes along with the parent.
     ''' </summary>
     Private Sub AddNewCustomerToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles AddNewCustomerToolStripMenuItem.Click
-        Dim frmEmployee As New frmAdminCustomer
-        frmEmployee.MdiParent = Me
-        frmEmployee.Show()
+        Dim frmCustomer As New frmAdminCustomer
+        frmCustomer.MdiParent = Me
+        frmCustomer.Show()
 
     End Sub
 
@@ -79,9 +79,9 @@ Public Class MDIParent
     End Sub
 
     Private Sub CustomerToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CustomerToolStripMenuItem1.Click
-        Dim frmReportEmployee As New CustomerReport
-        frmReportEmployee.MdiParent = Me
-        frmReportEmployee.Show()
+        Dim frmReportCustomer As New CustomerReport
+        frmReportCustomer.MdiParent = Me
+        frmReportCustomer.Show()
     End Sub
 
     Private Sub ProductsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProductsToolStripMenuItem.Click
@@ -91,9 +91,9 @@ Public Class MDIParent
     End Sub
 
     Private Sub CustomerToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim frmEmployee As New frmAdminCustomer
-        frmEmployee.MdiParent = Me
-        frmEmployee.Show()
+        Dim frmCustomer As New frmAdminCustomer
+        frmCustomer.MdiParent = Me
+        frmCustomer.Show()
     End Sub
 
     Private Sub ProductToolStripMenuItem_Click(sender As Object, e As EventArgs)

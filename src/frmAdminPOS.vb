@@ -102,14 +102,12 @@ Public Class frmAdminPOS
         ' rate into txtAmount.
         txtServiceRate.Text = DataGridView1.Item(3, i).Value
 
-        Dim connetionString As String
         Dim connection As OleDbConnection
         Dim command As OleDbCommand
         Dim dataadapter As OleDbDataAdapter
         Dim sql As String
 
-        connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=C:\Gym\Gym.mdb"
-        connection = New OleDbConnection(connetionString)
+        connection = New OleDbConnection(cn)
 
         Dim ds As DataSet
         Dim dt As DataTable
@@ -162,12 +160,12 @@ Public Class frmAdminPOS
                 amount += item1.SubItems(4).Text
             Next
 
-            Dim avgProductPrice As Integer
-            avgProductPrice = CDec(txtAmount.Text)
-            avgProductPrice = Convert.ToInt32(CDec(amount))
-            txtAmount.Text = Format(avgProductPrice, "0.00")
+            Dim roundedAmount As Integer
+            roundedAmount = CDec(txtAmount.Text)
+            roundedAmount = Convert.ToInt32(CDec(amount))
+            txtAmount.Text = Format(roundedAmount, "0.00")
 
-            amount = CDbl(Format(avgProductPrice, "0.00"))
+            amount = CDbl(Format(roundedAmount, "0.00"))
 
             txtAmount.Text = amount.ToString
 
@@ -181,9 +179,8 @@ Public Class frmAdminPOS
 
             txtAmount.Text = totalAmount
 
-            Dim avgPrice As Integer
-            avgPrice = CDec(txtAmount.Text)
-            txtAmount.Text = Format(avgPrice, "0.00")
+            totalAmount = CDec(txtAmount.Text)
+            txtAmount.Text = Format(totalAmount, "0.00")
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -226,10 +223,6 @@ Public Class frmAdminPOS
 
             dr.Close()
             conn.Close()
-            Dim label2 As String
-
-            label2 = label.Substring(0, 3)
-
             If cmbMembership.Text = "" Then
                 ' With an empty table the loop never runs, and this supplies the first number.
                 cmbMembership.Text = "CTR0001"
@@ -580,8 +573,6 @@ Public Class frmAdminPOS
 
 
             If dr.HasRows Then
-                Dim avgProductPrice As Decimal
-
                 While dr.Read
 
                     txtPrice.Text = dr("ProductPrice".ToString)
@@ -596,9 +587,9 @@ Public Class frmAdminPOS
 
         dr.Close()
         conn.Close()
-        Dim avgProductPrice2 As Double
-        avgProductPrice2 = CDec(txtPrice.Text)
-        txtPrice.Text = Format(avgProductPrice2, "0.00")
+        Dim price As Double
+        price = CDec(txtPrice.Text)
+        txtPrice.Text = Format(price, "0.00")
 
         ' Setting the quantity fires txtQuantity_TextChanged, which recomputes the amount from the
         ' new price.
@@ -646,14 +637,12 @@ Public Class frmAdminPOS
             dr.Close()
             conn.Close()
 
-            Dim connetionString As String
             Dim connection As OleDbConnection
             Dim command As OleDbCommand
             Dim dataadapter As OleDbDataAdapter
             Dim sql As String
 
-            connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=C:\Gym\Gym.mdb"
-            connection = New OleDbConnection(connetionString)
+            connection = New OleDbConnection(cn)
             connection.Open()
 
             sql = "Select ItemNo, ServiceRate  from tblTransactionProduct where TransactionID = ?"
@@ -683,24 +672,24 @@ Public Class frmAdminPOS
             ' if you don't want any gridlines, then False in below
             ListView2.GridLines = True
 
-            Dim totalHours As Double
+            Dim rateTotal As Double
             Dim item2 As ListViewItem
-            totalHours = 0.0
+            rateTotal = 0.0
 
             For Each item2 In ListView2.Items
-                totalHours += item2.SubItems(1).Text
+                rateTotal += item2.SubItems(1).Text
             Next
 
-            Dim avgProductPrice As Integer
-            avgProductPrice = CDec(txtServiceRate.Text)
-            avgProductPrice = Convert.ToInt32(CDec(totalHours))
-            txtServiceRate.Text = Format(avgProductPrice, "0.00")
+            Dim roundedRate As Integer
+            roundedRate = CDec(txtServiceRate.Text)
+            roundedRate = Convert.ToInt32(CDec(rateTotal))
+            txtServiceRate.Text = Format(roundedRate, "0.00")
 
 
-            totalHours = CDbl(Format(avgProductPrice, "0.00"))
+            rateTotal = CDbl(Format(roundedRate, "0.00"))
             ' This write fires txtServiceRate_TextChanged, which replaces txtAmount with the rate.
             ' For that reason the product total is summed and added after it.
-            txtServiceRate.Text = totalHours.ToString
+            txtServiceRate.Text = rateTotal.ToString
 
 
 
@@ -745,12 +734,12 @@ Public Class frmAdminPOS
                 amount += item1.SubItems(4).Text
             Next
 
-            Dim avgProductPrice2 As Integer
-            avgProductPrice2 = CDec(txtAmount.Text)
-            avgProductPrice2 = Convert.ToInt32(CDec(amount))
-            txtAmount.Text = Format(avgProductPrice2, "0.00")
+            Dim roundedAmount As Integer
+            roundedAmount = CDec(txtAmount.Text)
+            roundedAmount = Convert.ToInt32(CDec(amount))
+            txtAmount.Text = Format(roundedAmount, "0.00")
 
-            amount = CDbl(Format(avgProductPrice2, "0.00"))
+            amount = CDbl(Format(roundedAmount, "0.00"))
             txtAmount.Text = amount.ToString
 
             Dim serviceRate As Integer
@@ -790,10 +779,9 @@ Public Class frmAdminPOS
     ''' </summary>
     Private Sub txtQuantity_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtQuantity.TextChanged
 
-        Dim avgProductPrice As Integer
-        avgProductPrice = Val(txtPrice.Text)
-        avgProductPrice = Val(txtPrice.Text) * Val(txtQuantity.Text)
-        txtAmount.Text = Format(avgProductPrice, "0.00")
+        Dim amount As Integer
+        amount = Val(txtPrice.Text) * Val(txtQuantity.Text)
+        txtAmount.Text = Format(amount, "0.00")
 
         Dim totalAmount As Double
         totalAmount = CDec(txtAmount.Text)
@@ -833,9 +821,9 @@ Public Class frmAdminPOS
         ' Hours times rate: 3 hours at 150.00 gives 450.00. An empty hours box counts as 0 hours.
         txtAmount.Text = hour * rate
 
-        Dim changeValue As Integer
-        changeValue = CDec(txtAmount.Text)
-        txtAmount.Text = Format(changeValue, "0.00")
+        Dim amount As Integer
+        amount = CDec(txtAmount.Text)
+        txtAmount.Text = Format(amount, "0.00")
 
     End Sub
 
@@ -889,9 +877,7 @@ Public Class frmAdminPOS
 
 
                 If dr.HasRows Then
-                    Dim avgPrice As Decimal
                     Dim servicePrice As Integer
-                    avgPrice = 0
                     While dr.Read
 
                         ' If several rows match, the last one read sets the rate.
@@ -922,9 +908,7 @@ Public Class frmAdminPOS
 
 
                 If dr.HasRows Then
-                    Dim avgPrice As Decimal
                     Dim servicePrice As Integer
-                    avgPrice = 0
                     While dr.Read
 
                         txtServiceRate.Text = dr("Price".ToString)
@@ -969,14 +953,14 @@ Public Class frmAdminPOS
             ' Time-in is enabled only once a service rate has been found.
             btnIN.Enabled = True
 
-            Dim avgPrice As Integer
+            Dim rate As Integer
             ' Both boxes must parse as numbers here. The rate is held as an Integer, so 149.50
             ' rounds half to even to 150 and shows as 150.00. This also overwrites txtAmount with
             ' the rate, which is why callers add product totals afterwards.
-            avgPrice = CDec(txtAmount.Text)
-            avgPrice = CDec(txtServiceRate.Text)
-            txtServiceRate.Text = Format(avgPrice, "0.00")
-            txtAmount.Text = Format(avgPrice, "0.00")
+            rate = CDec(txtAmount.Text)
+            rate = CDec(txtServiceRate.Text)
+            txtServiceRate.Text = Format(rate, "0.00")
+            txtAmount.Text = Format(rate, "0.00")
             txtAmount.Text = txtServiceRate.Text
 
         End If
