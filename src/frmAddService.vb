@@ -25,31 +25,24 @@ Public Class frmAddService
         If cmbCategory.Text = "" Then
             MsgBox("Please select Category first or Add new Service Name")
         Else
-            Dim num As Integer
-
             Dim zeroes As String = "00"
-            Dim cat As String = "00"
-            cat = Mid(cmbCategory.Text, 1, 2)
+            Dim cat As String = Mid(cmbCategory.Text, 1, 2)
 
-            Dim name As String
-            name = cmbCategory.Text
+            Dim code As String = cat & zeroes
 
-            Dim make As String = cat & zeroes
+            Dim nextNum As Integer
 
-            Dim pid As Integer
-
-            num = 0
             ' Each row of these letters with the highest number so far sets the code one past it.
             ' With "Yo0001" and "Yo0003" stored and category "Yoga" the code is "Yo0004"; with none
             ' it is "Yo0001", and past 99 the suffix grows to three digits.
-            txtCode.Text = make & "01"
+            txtCode.Text = code & "01"
             While dr.Read()
 
-                If Mid(dr("ServiceCode"), 1, Len(cat)) = cat AndAlso Val(Mid(dr("ServiceCode"), Len(cat) + 1)) >= pid Then
-                    pid = Val(Mid(dr("ServiceCode"), Len(cat) + 1))
-                    pid += 1
-                    make = cat & zeroes & pid.ToString("00")
-                    txtCode.Text = make
+                If Mid(dr("ServiceCode"), 1, Len(cat)) = cat AndAlso Val(Mid(dr("ServiceCode"), Len(cat) + 1)) >= nextNum Then
+                    nextNum = Val(Mid(dr("ServiceCode"), Len(cat) + 1))
+                    nextNum += 1
+                    code = cat & zeroes & nextNum.ToString("00")
+                    txtCode.Text = code
                 End If
 
             End While

@@ -6,7 +6,7 @@ Public Class frmAdminCustomer
     Private Sub frmAdminCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' lblDate holds today's short date. New rows use it as the join date, and the membership
         ' code is built from it.
-        lblDate.Text = Format(Now.ToShortDateString, "")
+        lblDate.Text = Now.ToShortDateString
         ' Two digits allow ages 0 to 99.
         txtAge.MaxLength = 2
 
@@ -58,27 +58,23 @@ Public Class frmAdminCustomer
         cmbGender.Text = ""
         cmbCategory.Text = ""
         ' A grid click puts the row's join date here; a new customer joins today.
-        lblDate.Text = Format(Now.ToShortDateString, "")
+        lblDate.Text = Now.ToShortDateString
 
         conn = New OleDb.OleDbConnection(cn)
         Dim cmd As New OleDb.OleDbCommand("Select CustomerNo from CustomerInfo", conn)
         conn.Open()
         dr = cmd.ExecuteReader
         Dim Number As String
-        Dim Number1 As String = "CUST0001"
-        Dim NumLen As Integer
-        Dim NewNumber As String
+        Dim NextNum As Integer
         ' The new number is one past the highest number stored: with "CUST00001" and "CUST00007"
         ' the next is "CUST00008".
         While dr.Read
-            If Val(Mid(dr(0), 5)) >= NumLen Then
+            If Val(Mid(dr(0), 5)) >= NextNum Then
                 Number = dr(0)
                 ' The digits after "CUST" are converted to Integer implicitly. "00002" becomes 2.
-                NumLen = Number.Substring(4, Number.Length - 4)
-                NumLen = NumLen + 1
-                NewNumber = Number.Substring(0, 4) & NumLen.ToString("00000")
-                Number1 = NewNumber
-                txtCustomerNo.Text = Number1
+                NextNum = Number.Substring(4, Number.Length - 4)
+                NextNum = NextNum + 1
+                txtCustomerNo.Text = Number.Substring(0, 4) & NextNum.ToString("00000")
             End If
         End While
         dr.Close()
@@ -160,56 +156,44 @@ Public Class frmAdminCustomer
                 MsgBox("Record Saved Successfully!")
 
                 'General Membership
-                Dim FName As String
-                Dim MName As String
+                Dim LastInitial As String
+                Dim FirstLetters As String
                 Dim Month As String = ""
                 Dim Month1 As String = ""
                 Dim Day As String = ""
-                Dim LastNum As String = ""
                 Dim today As DateTime
-                Dim cat As String
                 If cmbCategory.Text = "Member" Then
-
-
-                    FName = txtLastName.Text
-                    MName = ""
-                    Month = ""
-                    Month1 = ""
-                    Day = ""
-                    LastNum = ""
 
 
                     today = DateTime.Now
 
-                    cat = cmbCategory.Text
                     ' These cuts assume the short date starts with the month, as M/d/yyyy does.
                     ' For "1/19/2012", Month is "1", Month1 is "1/" and Day is "19". For
-                    ' "11/5/2012", Month1 is "11" and LastNum is "05": the day gets two digits.
+                    ' "11/5/2012", Month1 is "11" and Day is "05": the day gets two digits.
                     Month = lblDate.Text.Substring(0, 1)
                     Month1 = lblDate.Text.Substring(0, 2)
                     Day = lblDate.Text.Split("/")(1).PadLeft(2, "0")
-                    LastNum = Day
                     ' A one-letter first name gives its one letter.
-                    FName = txtLastName.Text.Substring(0, 1)
-                    MName = Mid(txtFirstName.Text, 1, 2)
+                    LastInitial = txtLastName.Text.Substring(0, 1)
+                    FirstLetters = Mid(txtFirstName.Text, 1, 2)
 
-                    Dim Nums As String
+                    Dim MemberCode As String
                     ' A one-digit month gets a leading zero. For first name "Maria", last name
                     ' "Cruz" on "1/19/2012", the code is "MaC" & "0" & "1" & "19" & "2012" =
                     ' "MaC01192012". The year comes from the clock, not from lblDate.
                     If Month1 <> "10" And Month1 <> "11" And Month1 <> "12" Then
 
-                        Nums = MName & FName & "0" & Month & Day & today.Year
+                        MemberCode = FirstLetters & LastInitial & "0" & Month & Day & today.Year
 
 
                     Else
-                        Nums = MName & FName & Month1 & LastNum & today.Year
+                        MemberCode = FirstLetters & LastInitial & Month1 & Day & today.Year
 
                     End If
 
                     ' cmbCategory carries the code into the membership insert below, and is
                     ' cleared after the insert.
-                    cmbCategory.Text = Nums
+                    cmbCategory.Text = MemberCode
 
                     str2 = "Insert into tblMembership values (?,?,?,?)"
                     cmd2 = New OleDb.OleDbCommand(str2, conn)
@@ -277,16 +261,14 @@ Public Class frmAdminCustomer
     ''' through.
     ''' </summary>
     Private Sub txtLastName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLastName.KeyPress
-        Dim numbers As Char = e.KeyChar
-        If Char.IsNumber(numbers) Then
+        If Char.IsNumber(e.KeyChar) Then
             e.Handled = True
 
         End If
     End Sub
 
     Private Sub cmbGender_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbGender.KeyPress
-        Dim numbers As Char = e.KeyChar
-        If Char.IsNumber(numbers) Then
+        If Char.IsNumber(e.KeyChar) Then
             e.Handled = True
 
         End If
@@ -296,16 +278,14 @@ Public Class frmAdminCustomer
     ''' Only letters are blocked, so digits and punctuation can be typed into the age.
     ''' </summary>
     Private Sub txtAge_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAge.KeyPress
-        Dim letters As Char = e.KeyChar
-        If Char.IsLetter(letters) Then
+        If Char.IsLetter(e.KeyChar) Then
             e.Handled = True
 
         End If
     End Sub
 
     Private Sub txtContactNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtContactNo.KeyPress
-        Dim letters As Char = e.KeyChar
-        If Char.IsLetter(letters) Then
+        If Char.IsLetter(e.KeyChar) Then
             e.Handled = True
 
         End If

@@ -14,51 +14,51 @@ Public Class frmAdminProduct
             MsgBox("Please select Category first")
         Else
             If txtProductCategory.Text = "Drink" Then
-                Dim DR0001 As String = "DR0001"
-                Dim value1 As Integer = 0
+                Dim code As String = "DR0001"
+                Dim nextNum As Integer = 0
                 ' With no code of this prefix stored the loop sets nothing, and the default below
                 ' is used.
                 While dr.Read
                     ' Each code of this prefix with the highest number so far sets the code one
                     ' past it: with "DR0001" and "DR0003" stored the result is "DR0004".
-                    If dr("ProductCode") Like "DR*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
-                        value1 = Mid(dr("ProductCode"), 3)
-                        value1 = value1 + 1
-                        DR0001 = DR0001.Substring(0, 4) + value1.ToString("00")
-                        txtProductNo.Text = DR0001
+                    If dr("ProductCode") Like "DR*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= nextNum Then
+                        nextNum = Mid(dr("ProductCode"), 3)
+                        nextNum = nextNum + 1
+                        code = code.Substring(0, 4) + nextNum.ToString("00")
+                        txtProductNo.Text = code
                     End If
                 End While
-                If value1 = 0 Then
+                If nextNum = 0 Then
                     txtProductNo.Text = "DR0001"
 
                 End If
             ElseIf txtProductCategory.Text = "Food" Then
-                Dim FO0001 As String = "FO0001"
-                Dim value1 As Integer = 0
+                Dim code As String = "FO0001"
+                Dim nextNum As Integer = 0
                 While dr.Read
-                    If dr("ProductCode") Like "FO*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
-                        value1 = Mid(dr("ProductCode"), 3)
-                        value1 = value1 + 1
-                        FO0001 = FO0001.Substring(0, 4) + value1.ToString("00")
-                        txtProductNo.Text = FO0001
+                    If dr("ProductCode") Like "FO*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= nextNum Then
+                        nextNum = Mid(dr("ProductCode"), 3)
+                        nextNum = nextNum + 1
+                        code = code.Substring(0, 4) + nextNum.ToString("00")
+                        txtProductNo.Text = code
                     End If
                 End While
-                If value1 = 0 Then
+                If nextNum = 0 Then
                     txtProductNo.Text = "FO0001"
 
                 End If
             Else
-                Dim GA0001 As String = "GA0001"
-                Dim value1 As Integer = 0
+                Dim code As String = "GA0001"
+                Dim nextNum As Integer = 0
                 While dr.Read
-                    If dr("ProductCode") Like "GA*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= value1 Then
-                        value1 = Mid(dr("ProductCode"), 3)
-                        value1 = value1 + 1
-                        GA0001 = GA0001.Substring(0, 4) + value1.ToString("00")
-                        txtProductNo.Text = GA0001
+                    If dr("ProductCode") Like "GA*" AndAlso Val(Mid(dr("ProductCode"), 3)) >= nextNum Then
+                        nextNum = Mid(dr("ProductCode"), 3)
+                        nextNum = nextNum + 1
+                        code = code.Substring(0, 4) + nextNum.ToString("00")
+                        txtProductNo.Text = code
                     End If
                 End While
-                If value1 = 0 Then
+                If nextNum = 0 Then
                     txtProductNo.Text = "GA0001"
 
                 End If
@@ -149,7 +149,7 @@ Public Class frmAdminProduct
         txtProductQuantity.Enabled = False
         DateTimePicker1.Enabled = False
         DateTimePicker2.Enabled = False
-        lblDate.Text = Format((Now.ToShortDateString), "")
+        lblDate.Text = Now.ToShortDateString
 
 
         conn = New OleDbConnection(cn)

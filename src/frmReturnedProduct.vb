@@ -6,7 +6,7 @@ Public Class frmReturnedProduct
 
     Private Sub frmReturnedProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ProductInfoTableAdapter.Fill(Me.GymDataSet.ProductInfo)
-        lblDate.Text = Format(Now.ToShortDateString, "")
+        lblDate.Text = Now.ToShortDateString
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
