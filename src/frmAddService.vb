@@ -130,13 +130,13 @@ Public Class frmAddService
     End Sub
 
     Private Sub txtPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
-        ' Only digits, backspace and a single decimal point get through; Chr(0) swallows any other
-        ' key.
-        If InStr("0123456789." & Chr(8), e.KeyChar) = 0 Then
-            e.KeyChar = Chr(0)
+        ' Only digits, backspace and a single decimal point get through; vbNullChar swallows any
+        ' other key.
+        If InStr("0123456789." & vbBack, e.KeyChar) = 0 Then
+            e.KeyChar = vbNullChar
         Else
             If e.KeyChar = "." Then
-                If InStr(txtPrice.Text, ".") > 0 Then e.KeyChar = Chr(0)
+                If InStr(txtPrice.Text, ".") > 0 Then e.KeyChar = vbNullChar
             End If
         End If
     End Sub

@@ -246,7 +246,7 @@ Public Class frmAdminPOS
         dr = cmd.ExecuteReader
 
         While dr.Read
-            TextBox1.Text = dr("CustomerID".ToString)
+            TextBox1.Text = dr("CustomerID")
 
         End While
 
@@ -262,9 +262,9 @@ Public Class frmAdminPOS
             dr = cmd.ExecuteReader
             While dr.Read
 
-                txtLastName.Text = dr("LastName".ToString)
-                txtFirstName.Text = dr("FirstName".ToString)
-                txtMI.Text = dr("MiddleName".ToString)
+                txtLastName.Text = dr("LastName")
+                txtFirstName.Text = dr("FirstName")
+                txtMI.Text = dr("MiddleName")
 
             End While
         End If
@@ -575,7 +575,7 @@ Public Class frmAdminPOS
             If dr.HasRows Then
                 While dr.Read
 
-                    txtPrice.Text = dr("ProductPrice".ToString)
+                    txtPrice.Text = dr("ProductPrice")
 
                 End While
             Else
@@ -790,15 +790,15 @@ Public Class frmAdminPOS
     End Sub
 
     Private Sub txtQuantity_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtQuantity.KeyPress
-        ' Only digits and backspace (Chr(8)) pass; every other key is blanked. Pasted text does
+        ' Only digits and backspace pass; every other key is blanked. Pasted text does
         ' not go through KeyPress.
-        If InStr("0123456789" & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then
             e.KeyChar = ""
         End If
     End Sub
 
     Private Sub txtRoomRate_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtRoomRate.KeyPress
-        If InStr("0123456789" & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then
             e.KeyChar = ""
         End If
 
@@ -806,7 +806,7 @@ Public Class frmAdminPOS
 
     Private Sub txtPaid_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtPaid.KeyPress
         ' Whole numbers only, so a payment cannot be typed with cents.
-        If InStr("0123456789" & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then
             e.KeyChar = ""
         End If
     End Sub
@@ -881,7 +881,7 @@ Public Class frmAdminPOS
                     While dr.Read
 
                         ' If several rows match, the last one read sets the rate.
-                        txtServiceRate.Text = dr("Price".ToString)
+                        txtServiceRate.Text = dr("Price")
 
                         servicePrice = CDec(txtServiceRate.Text)
                         txtServiceRate.Text = Format(servicePrice, "0.00")
@@ -911,7 +911,7 @@ Public Class frmAdminPOS
                     Dim servicePrice As Integer
                     While dr.Read
 
-                        txtServiceRate.Text = dr("Price".ToString)
+                        txtServiceRate.Text = dr("Price")
 
                         servicePrice = CDec(txtServiceRate.Text)
                         txtServiceRate.Text = Format(servicePrice, "0.00")

@@ -27,12 +27,12 @@ Public Class frmAdminPayment
 
     Private Sub txtPrice_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
         ' Backspace stays allowed so editing still works. InStr returns 0 for any other key, and
-        ' setting KeyChar to Chr(0) swallows the keystroke.
+        ' setting KeyChar to vbNullChar swallows the keystroke.
         If InStr("0123456789." & vbBack, e.KeyChar) = 0 Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = vbNullChar
         ElseIf e.KeyChar = "." Then
             ' Only one decimal point is allowed, so "12.5" cannot become "12.5.".
-            If InStr(txtPrice.Text, ".") > 0 Then e.KeyChar = Chr(0)
+            If InStr(txtPrice.Text, ".") > 0 Then e.KeyChar = vbNullChar
         End If
     End Sub
 
@@ -42,6 +42,6 @@ Public Class frmAdminPayment
 
     Private Sub txtProductQuantity_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductQuantity.KeyPress
         ' Quantity accepts only digits and backspace, so no decimal point or sign can be typed.
-        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then e.KeyChar = Chr(0)
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then e.KeyChar = vbNullChar
     End Sub
 End Class

@@ -182,9 +182,9 @@ Public Class frmAdminProduct
     End Sub
 
     Private Sub txtPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
-        ' Chr(8) is backspace, so editing still works. Every other key outside digits and "." is
+        ' Backspace passes, so editing still works. Every other key outside digits and "." is
         ' blanked.
-        If InStr("0123456789." & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789." & vbBack, e.KeyChar) = 0 Then
             e.KeyChar = ""
         Else
             If e.KeyChar = "." Then
@@ -203,7 +203,7 @@ Public Class frmAdminProduct
 
     Private Sub txtProductQuantity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductQuantity.KeyPress
         ' Quantity takes whole numbers only, so "." is not in this list.
-        If InStr("0123456789" & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then
             e.KeyChar = ""
         End If
     End Sub

@@ -136,11 +136,11 @@ Public Class frmEditProduct
         i = DataGridView1.CurrentRow.Index
         ' Columns 0 to 4 rely on the column order of select * on ProductInfo: code, category,
         ' name, price, quantity.
-        txtProductNo.Text() = DataGridView1.Item(0, i).Value
-        txtProductCategory.Text() = DataGridView1.Item(1, i).Value
-        txtProductName.Text() = DataGridView1.Item(2, i).Value
-        txtPrice.Text() = DataGridView1.Item(3, i).Value
-        txtProductQuantity.Text() = DataGridView1.Item(4, i).Value
+        txtProductNo.Text = DataGridView1.Item(0, i).Value
+        txtProductCategory.Text = DataGridView1.Item(1, i).Value
+        txtProductName.Text = DataGridView1.Item(2, i).Value
+        txtPrice.Text = DataGridView1.Item(3, i).Value
+        txtProductQuantity.Text = DataGridView1.Item(4, i).Value
         conn = New OleDb.OleDbConnection(cn)
     End Sub
 
@@ -157,8 +157,8 @@ Public Class frmEditProduct
     End Sub
 
     Private Sub txtPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
-        ' Chr(8) is backspace, and it is allowed so the user can still erase.
-        If InStr("0123456789." & Chr(8), e.KeyChar) = 0 Then
+        ' Backspace is allowed so the user can still erase.
+        If InStr("0123456789." & vbBack, e.KeyChar) = 0 Then
             'if a key isn't a digit, '.' or backspace,
             'then the keypress is suppressed
             e.KeyChar = ""
@@ -178,7 +178,7 @@ Public Class frmEditProduct
     End Sub
 
     Private Sub txtProductQuantity_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductQuantity.KeyPress
-        If InStr("0123456789" & Chr(8), e.KeyChar) = 0 Then
+        If InStr("0123456789" & vbBack, e.KeyChar) = 0 Then
             'if a key isn't a digit or backspace,
             'then the keypress is suppressed
             e.KeyChar = ""

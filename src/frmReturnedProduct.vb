@@ -36,7 +36,7 @@ Public Class frmReturnedProduct
             While dr.Read
                 ' If several rows share this name, the last one read wins; if none match, the old
                 ' quantity stays shown.
-                txtQuantity.Text = dr("Quantity".ToString)
+                txtQuantity.Text = dr("Quantity")
             End While
         Catch ex As Exception
             MsgBox(ex.Message)
