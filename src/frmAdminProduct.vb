@@ -269,10 +269,10 @@ Public Class frmAdminProduct
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim x As Integer
+        Dim response As Integer
 
-        x = MsgBox("Are you sure you want to delete the record?", MsgBoxStyle.YesNo, "Example Fitness Club")
-        If x = vbYes Then
+        response = MsgBox("Are you sure you want to delete the record?", MsgBoxStyle.YesNo, "Example Fitness Club")
+        If response = vbYes Then
 
             conn = New OleDbConnection(cn)
             Try
@@ -314,15 +314,15 @@ Public Class frmAdminProduct
     Private Sub DataGridView1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseUp
         ' An empty grid has no current row.
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
-        Dim a As Integer = DataGridView1.CurrentRow.Index
+        Dim row As Integer = DataGridView1.CurrentRow.Index
 
         ' Columns 0 to 4 are read by index as code, category, name, price and quantity. This
         ' matches the insert order, so reordering table columns shifts these fields.
-        txtProductNo.Text = DataGridView1(0, a).Value
-        txtProductCategory.Text = DataGridView1(1, a).Value
-        txtProductName.Text = DataGridView1(2, a).Value
-        txtPrice.Text = DataGridView1(3, a).Value
-        txtProductQuantity.Text = DataGridView1(4, a).Value
+        txtProductNo.Text = DataGridView1(0, row).Value
+        txtProductCategory.Text = DataGridView1(1, row).Value
+        txtProductName.Text = DataGridView1(2, row).Value
+        txtPrice.Text = DataGridView1(3, row).Value
+        txtProductQuantity.Text = DataGridView1(4, row).Value
 
 
         conn = New OleDbConnection(cn)
